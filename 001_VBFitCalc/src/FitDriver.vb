@@ -9,7 +9,7 @@ Imports System.Runtime.InteropServices
 ''' lookup unless EntryPoint is set. A missing DLL or export surfaces only at the first call to that
 ''' function.
 ''' </summary>
-Module FitDriver
+Public Module FitDriver
 #Region "**** ファイルオープン＆クローズ ****"
   '------------------------------------------------------------------
   '   INTERFACE FUNCTION-NAME : Open

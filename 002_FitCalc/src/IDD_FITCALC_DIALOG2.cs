@@ -1,6 +1,6 @@
 using System;
 using System.Windows.Forms;
-using FIT;
+using VB_FitCalc;
 
 namespace FitCalc
 {
@@ -63,7 +63,7 @@ namespace FitCalc
 
             // A returned handle of 0 is treated as failure, and the buttons stay in their closed
             // state.
-            hHandle = FIT.fit.FIT_Open(szIpAddress, 0x5007, null);
+            hHandle = FitDriver.FIT_Open(szIpAddress, 0x5007, null);
 
             if (hHandle == 0)
             {
@@ -83,7 +83,7 @@ namespace FitCalc
         private void IDC_BUTTON_CLOSE_Click(object sender, EventArgs e)
         {
             ushort usRet;
-            usRet = FIT.fit.FIT_Close(hHandle);
+            usRet = FitDriver.FIT_Close(hHandle);
             // On failure the buttons are left unchanged, so Close can be tried again on the same
             // handle.
             if (usRet != 0)
@@ -116,7 +116,7 @@ namespace FitCalc
 
             usSize = 16;
 
-            usRet = FIT.fit.FIT_Read(hHandle, ulVAddress, usSize, szReadData);
+            usRet = FitDriver.FIT_Read(hHandle, ulVAddress, usSize, szReadData);
 
             // The data boxes are written only on success, so after an error they keep their old
             // values.
@@ -174,7 +174,7 @@ namespace FitCalc
 
             usSize = 16;
 
-            usRet = FIT.fit.FIT_Write(hHandle, ulVAddress, usSize, szWriteData);
+            usRet = FitDriver.FIT_Write(hHandle, ulVAddress, usSize, szWriteData);
             if (usRet != 0)
             {
                 IDC_EDIT_RET.Text = "FIT_Write:エラー(" + usRet.ToString("X") + ")";
