@@ -1,0 +1,11 @@
+#!/usr/bin/env bash
+# Builds the FIT.DLL stand-in and every project, then runs all tests, under Xvfb where no display is set.
+set -euo pipefail
+cd "$(dirname "$0")"
+gcc -shared -fPIC -o stubs/FIT/FIT.DLL stubs/FIT/fit.c
+export LD_LIBRARY_PATH="$PWD/stubs/FIT${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
+if [ -n "${DISPLAY:-}" ]; then
+    dotnet test FitCalc.sln
+else
+    xvfb-run -a dotnet test FitCalc.sln
+fi
