@@ -22,9 +22,14 @@ unsigned short FIT_Open(const unsigned char *ip_address, unsigned short port_num
     return open_handle;
 }
 
+static int is_open(unsigned short handle)
+{
+    return handle != 0 && handle == open_handle;
+}
+
 static unsigned short check(unsigned short handle, unsigned int vaddress, unsigned short size)
 {
-    if (handle == 0 || handle != open_handle)
+    if (!is_open(handle))
         return ERROR_HANDLE;
     if ((unsigned long long)vaddress + size > MEMORY_SIZE)
         return ERROR_RANGE;
@@ -49,7 +54,7 @@ unsigned short FIT_Write(unsigned short handle, unsigned int vaddress, unsigned 
 
 unsigned short FIT_Close(unsigned short handle)
 {
-    if (handle == 0 || handle != open_handle)
+    if (!is_open(handle))
         return ERROR_HANDLE;
     open_handle = 0;
     return 0;
