@@ -7,5 +7,6 @@ export LD_LIBRARY_PATH="$PWD/stubs/FIT${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 if [ -n "${DISPLAY:-}" ]; then
     dotnet test FitCalc.sln
 else
-    xvfb-run -a dotnet test FitCalc.sln
+    # -noreset: Xvfb otherwise resets when its last client leaves, and a test host that connects then fails.
+    xvfb-run -a -s "-screen 0 1024x768x24 -noreset" dotnet test FitCalc.sln
 fi
