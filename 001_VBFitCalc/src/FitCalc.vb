@@ -154,6 +154,18 @@ Public Class FitCalc
     End Sub
 
     '***************************************************************************
+    '　関数名　：FitCalc_FormClosed
+    '　機能　　：[Form終了]イベント
+    '　戻り値　：なし
+    '　備考  　：クローズされていないデバイスをクローズする
+    '***************************************************************************
+    Private Sub FitCalc_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If (IDC_BUTTON_CLOSE.Enabled) Then
+            FitDriver.FIT_Close(hHandle)
+        End If
+    End Sub
+
+    '***************************************************************************
     '　関数名　：IDC_BUTTON_INPUT_Click
     '　機能　　：メモリを読み込む
     '　戻り値　：なし

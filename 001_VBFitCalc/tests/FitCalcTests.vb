@@ -141,10 +141,14 @@ Public Class FitCalcTests
     End Sub
 
     <Fact>
-    Public Sub Exit_ClosesTheForm()
+    Public Sub Exit_AfterOpen_ClosesTheDeviceAndTheForm()
         Dim form = Start()
+        OpenLocal(form)
+        Dim handle = CUShort(GetType(FitCalc).GetField("hHandle", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form))
         Press(form, "IDC_BUTTON_EXIT")
         Assert.True(form.IsDisposed)
+        ' The form's handle is no longer open, so closing it again fails.
+        Assert.NotEqual(0US, FitDriver.FIT_Close(handle))
     End Sub
 
 End Class

@@ -719,6 +719,7 @@ namespace FitCalc
             this.Name = "IDD_FITCALC_DIALOG";
             this.Text = "FitCalc";
             this.Load += new System.EventHandler(this.IDD_FITCALC_DIALOG_Load);
+            this.FormClosed += new System.Windows.Forms.FormClosedEventHandler(this.IDD_FITCALC_DIALOG_FormClosed);
             this.IDC_STATIC1.ResumeLayout(false);
             this.IDC_STATIC1.PerformLayout();
             this.IDC_STATIC6.ResumeLayout(false);

@@ -104,6 +104,15 @@ namespace FitCalc
             Close();
         }
 
+        // A device still open when the dialog closes, by Exit or otherwise, is closed here.
+        private void IDD_FITCALC_DIALOG_FormClosed(object sender, FormClosedEventArgs e)
+        {
+            if (IDC_BUTTON_CLOSE.Enabled)
+            {
+                FitDriver.FIT_Close(hHandle);
+            }
+        }
+
         private void IDC_BUTTON_INPUT_Click(object sender, EventArgs e)
         {
             uint ulVAddress;

@@ -1,5 +1,6 @@
 using System.Linq;
 using System.Windows.Forms;
+using VB_FitCalc;
 using Xunit;
 
 namespace FitCalc.Tests
@@ -154,11 +155,14 @@ namespace FitCalc.Tests
         }
 
         [Fact]
-        public void Exit_ClosesTheForm()
+        public void Exit_AfterOpen_ClosesTheDeviceAndTheForm()
         {
             var form = Start();
+            OpenLocal(form);
             Press(form, "IDC_BUTTON_EXIT");
             Assert.True(form.IsDisposed);
+            // The dialog's handle is no longer open, so closing it again fails.
+            Assert.NotEqual(0, FitDriver.FIT_Close(IDD_FITCALC_DIALOG.hHandle));
         }
     }
 }
