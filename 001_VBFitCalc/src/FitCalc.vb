@@ -93,7 +93,7 @@ Public Class FitCalc
 
         'FIT装置オープン
         hHandle = FitDriver.FIT_Open(bIPAddress, _
-                               CUShort(20487), _
+                               20487, _
                                Nothing)
         ' FIT_Open returns a handle rather than a status, so 0 is the only failure sign and no
         ' error code can be shown.
@@ -181,7 +181,6 @@ Public Class FitCalc
         ' Declares indices 0 to 16, so the buffer holds 17 bytes while the driver is told 16; only
         ' indices 0 to 15 are shown.
         Dim bBuffer(usSize) As Byte
-        Dim str(100) As Char
 
         ' The address box is read as hex. A blank, non-hex or over-32-bit entry throws before the
         ' read.
